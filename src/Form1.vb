@@ -1,0 +1,223 @@
+Imports MetroFramework
+Imports System.Security
+Imports System.Runtime.InteropServices
+
+Public Class Form1
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    End Sub
+    ''' <summary>
+    ''' Opens the chosen workbook and sets field 8 to 1900 for each customer number in column A of
+    ''' the first sheet.
+    ''' </summary>
+    Private Sub changeIXVARA(ByVal update As Integer)
+
+        Dim cusidLOC As String
+
+        ' Create a variable to store the location of the current excel file as a string
+        Dim xlsxFILE As String = MetroTextBox1.Text
+
+        Try
+
+
+            ' Now create the Excel Interop Application and open the File
+            Dim xlApp As New Microsoft.Office.Interop.Excel.Application
+            xlApp.Visible = True
+            Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook = xlApp.Workbooks.Open(xlsxFILE)
+            Dim xlWorkSheet As Microsoft.Office.Interop.Excel.Worksheet = xlWorkBook.Sheets(1)
+
+            ' Count the number of rows in column A  
+            Dim rowCOUNT As Microsoft.Office.Interop.Excel.Range = xlWorkSheet.Columns(1)
+            Dim xlLastRow As Integer
+            ' End(xlDown) stops at the last filled cell before the first blank in column A, so
+            ' rows after a gap are never read.
+            xlLastRow = rowCOUNT.End(Microsoft.Office.Interop.Excel.XlDirection.xlDown).Row
+            Dim i As Integer
+            ' Row 1 is treated as a header; customer numbers start at row 2.
+            For i = 2 To xlLastRow
+                ' Check CusID in Reference Column, Record the value into a variable
+                cusidLOC = xlWorkSheet.Cells(i, "A").value
+                ' UpdateIXVARA catches and reports its own errors, so a failed row shows a message
+                ' and the loop goes on to the next row.
+                UpdateIXVARA(cusidLOC)
+
+
+            Next i
+
+
+            ' Quit the Application
+            xlApp.Quit()
+            MsgBox("Success! Fields Updated with Value 1900 :)")
+
+
+        Catch ex As Exception
+            Dim message As String
+            message = "Sorry Something Went Wrong :/"
+            MsgBox(message & vbNewLine & ex.Message)
+        End Try ' Error trap
+    End Sub
+
+    Private Sub clearIXVARA(cusID As String)
+
+        Dim Message As String
+        Try
+
+            Dim USERname As String = "apiuser"
+            Dim PASSWORD As String = "YOUR_API_PASSWORD"
+
+
+            Dim WS As com.solnenia.api.SolneniaApi = New com.solnenia.api.SolneniaApi()
+            Dim WSAUTH As com.solnenia.api.ApiAuthentication = New com.solnenia.api.ApiAuthentication()
+            WSAUTH.Company = "DRAVERIX"
+            WSAUTH.LoginName = USERname
+            WSAUTH.Password = PASSWORD
+
+            WS.ApiAuthenticationValue = WSAUTH
+
+
+            Dim UPDATE As com.solnenia.api.UpdateCustomerRequest = New com.solnenia.api.UpdateCustomerRequest()
+
+            UPDATE.CustomerID = cusID
+            ' An empty string clears the field, so the customer no longer matches the Field8 =
+            ' 1900 query.
+            UPDATE.Field8 = ""
+
+            Dim RESPONSE As com.solnenia.api.UpdateCustomerResponse = WS.UpdateCustomer(UPDATE)
+        Catch ex As Exception
+            Message = "Sorry Something Went Wrong :/"
+            MsgBox(Message & vbNewLine & ex.Message)
+
+        End Try
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Sets field 8 to 1900 for one customer, with a new client and credentials on every call.
+    ''' </summary>
+    Private Sub UpdateIXVARA(cusID As String)
+
+        Dim Message As String
+        Try
+
+            Dim USERname As String = "apiuser"
+            Dim PASSWORD As String = "YOUR_API_PASSWORD"
+
+
+            Dim WS As com.solnenia.api.SolneniaApi = New com.solnenia.api.SolneniaApi()
+            Dim WSAUTH As com.solnenia.api.ApiAuthentication = New com.solnenia.api.ApiAuthentication()
+            WSAUTH.Company = "DRAVERIX"
+            WSAUTH.LoginName = USERname
+            WSAUTH.Password = PASSWORD
+
+            WS.ApiAuthenticationValue = WSAUTH
+
+
+            Dim UPDATE As com.solnenia.api.UpdateCustomerRequest = New com.solnenia.api.UpdateCustomerRequest()
+
+            UPDATE.CustomerID = cusID
+            ' This value must match the filter in MetroButton1_Click, or the clear pass will not
+            ' find these customers.
+            UPDATE.Field8 = 1900
+
+            Dim RESPONSE As com.solnenia.api.UpdateCustomerResponse = WS.UpdateCustomer(UPDATE)
+        Catch ex As Exception
+            Message = "Sorry Something Went Wrong :/"
+            MsgBox(Message & vbNewLine & ex.Message)
+
+        End Try
+
+
+    End Sub
+
+    Private Sub MetroButton3_Click(sender As Object, e As EventArgs) Handles MetroButton3.Click
+        Try
+            Dim fileNAME As String
+
+            Using theDialog As New OpenFileDialog
+                ' If the dialog is cancelled, the text box keeps its previous path.
+                If theDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    fileNAME = theDialog.FileName
+
+                    ' SET VALUE TEXTBOX
+                    MetroTextBox1.Text = fileNAME
+                    MetroTextBox1.Refresh()
+                End If
+            End Using
+
+        Catch ex As Exception
+            Dim message As String
+            message = "You didn't Select a Sheet!"
+            MsgBox(message & vbNewLine & ex.Message)
+        End Try ' Error trap
+    End Sub
+
+    ''' <summary>
+    ''' Finds every customer whose field 8 is 1900, page by page, and clears the field on each one.
+    ''' </summary>
+    Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MetroButton1.Click
+
+        Dim serviceProviderOrderFields_Uri As New Uri("https://api.solnenia.com/4.0/DRAVERIX/model")
+        Dim serviceProviderOrderFieldscontext As SytarelOdata.SolneniaContext = New SytarelOdata.SolneniaContext(serviceProviderOrderFields_Uri)
+        serviceProviderOrderFieldscontext.Credentials = New System.Net.NetworkCredential("apiuser", "YOUR_API_PASSWORD")
+        Dim CusID As String
+
+
+        ' Load the first page of results.
+
+
+        Dim customerOrderPage As Data.Services.Client.DataServiceQueryContinuation(Of SytarelOdata.Customer) = Nothing
+
+
+        ' The Where filter is sent to the service, so only matching customers come back.
+        Dim query As Data.Services.Client.DataServiceQuery(Of SytarelOdata.Customer) = serviceProviderOrderFieldscontext.Customers.Where(Of SytarelOdata.Customer)(Function(c) c.Field8 = 1900)
+
+        Dim response As Data.Services.Client.QueryOperationResponse(Of SytarelOdata.Customer)
+
+
+        Dim i As Integer
+        Try
+            response = query.Execute()
+
+
+            ' Loop until a page is returned successfully or an error is returned.
+            Do
+
+
+                Console.WriteLine("Page {0}:", i + 1)
+
+
+                ' The first pass uses the response from query.Execute; later passes fetch the next
+                ' page from the continuation.
+                If customerOrderPage IsNot Nothing Then
+
+
+                    response = serviceProviderOrderFieldscontext.Execute(customerOrderPage)
+
+
+                End If
+                For Each customerOrder As SytarelOdata.Customer In response
+                    CusID = customerOrder.CustomerID
+                    clearIXVARA(CusID)
+
+                Next
+
+
+                ' GetContinuation returns Nothing on the last page, which ends the loop.
+                customerOrderPage = response.GetContinuation()
+
+
+            Loop While customerOrderPage IsNot Nothing
+
+            MsgBox("Success! Fields Cleared :)")
+        Catch queryError As Data.Services.Client.DataServiceQueryException
+            Throw New ApplicationException("An error occurred during query execution.", queryError)
+        End Try
+
+
+    End Sub
+
+    Private Sub MetroButton2_Click(sender As Object, e As EventArgs) Handles MetroButton2.Click
+        Dim value As Integer = 1
+        changeIXVARA(value)
+    End Sub
+End Class
