@@ -156,7 +156,7 @@ Public Class Form1
     ''' </summary>
     Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MetroButton1.Click
 
-        Dim serviceProviderOrderFields_Uri As New Uri("https://api.solnenia.com/4.0/DRAVERIX/model")
+        Dim serviceProviderOrderFields_Uri As New Uri(My.Settings.UpdateIXVARA_SytarelOdata_SolneniaContext)
         Dim serviceProviderOrderFieldscontext As SytarelOdata.SolneniaContext = New SytarelOdata.SolneniaContext(serviceProviderOrderFields_Uri)
         serviceProviderOrderFieldscontext.Credentials = New System.Net.NetworkCredential("apiuser", "YOUR_API_PASSWORD")
         Dim CusID As String
@@ -169,7 +169,7 @@ Public Class Form1
 
 
         ' The Where filter is sent to the service, so only matching customers come back.
-        Dim query As Data.Services.Client.DataServiceQuery(Of SytarelOdata.Customer) = serviceProviderOrderFieldscontext.Customers.Where(Of SytarelOdata.Customer)(Function(c) c.Field8 = 1900)
+        Dim query As Data.Services.Client.DataServiceQuery(Of SytarelOdata.Customer) = serviceProviderOrderFieldscontext.Customers.Where(Function(c) c.Field8 = 1900)
 
         Dim response As Data.Services.Client.QueryOperationResponse(Of SytarelOdata.Customer)
 

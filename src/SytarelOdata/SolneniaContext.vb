@@ -68,6 +68,17 @@ Public Class SolneniaContext
     End Function
     
     ''' <summary>
+    ''' Maps a server type name in fullNamespace to the class of the same name in
+    ''' languageDependentNamespace in this assembly, or to Nothing.
+    ''' </summary>
+    Protected Function DefaultResolveType(ByVal typeName As String, ByVal fullNamespace As String, ByVal languageDependentNamespace As String) As System.Type
+        If typeName.StartsWith(fullNamespace + ".", StringComparison.Ordinal) Then
+            Return Me.GetType().Assembly.GetType(languageDependentNamespace + typeName.Substring(fullNamespace.Length), False)
+        End If
+        Return Nothing
+    End Function
+    
+    ''' <summary>
     ''' This is the outgoing counterpart of ResolveTypeFromName. An instance of
     ''' UpdateIXVARA.SytarelOdata.Order is written as "Solnenia.Api.Models.Order".
     ''' </summary>

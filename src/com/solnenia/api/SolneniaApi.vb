@@ -18,8 +18,6 @@ Namespace com.solnenia.api
     Partial Public Class SolneniaApi
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        Private apiAuthenticationValueField As ApiAuthentication
-        
         ''' <summary>
         ''' There is one SendOrPostCallback per service operation, named for the operation plus
         ''' OperationCompleted, and each is matched one to one by an event of the same stem further
@@ -378,12 +376,6 @@ Namespace com.solnenia.api
         Private UpdateEmailTemplateOperationCompleted As System.Threading.SendOrPostCallback
         
         ''' <summary>
-        ''' Every Boolean field starts False, and this one is no exception until something assigns
-        ''' it.
-        ''' </summary>
-        Private useDefaultCredentialsSetExplicitly As Boolean
-        
-        ''' <summary>
         ''' Each completion event has its own handler delegate type, named for the operation plus
         ''' CompletedEventHandler. In Visual Basic, RaiseEvent on an event with no handlers does
         ''' nothing, so a handler must be attached before a completion is raised or that completion
@@ -392,48 +384,6 @@ Namespace com.solnenia.api
         ''' The proxy keeps a strong reference to every handler's target, so a form subscribed here
         ''' stays reachable for as long as the proxy does unless RemoveHandler is called.
         ''' </summary>
-        Public Event DeleteEmailTemplateCompleted As DeleteEmailTemplateCompletedEventHandler
-        
-        Public Event EnsureMailFoldersCompleted As EnsureMailFoldersCompletedEventHandler
-        
-        Public Event CreateMailFolderCompleted As CreateMailFolderCompletedEventHandler
-        
-        Public Event UpdateMailFolderCompleted As UpdateMailFolderCompletedEventHandler
-        
-        Public Event DeleteMailFolderCompleted As DeleteMailFolderCompletedEventHandler
-        
-        Public Event EmptyMailFolderCompleted As EmptyMailFolderCompletedEventHandler
-        
-        Public Event GetCustomerSocialNetworksCompleted As GetCustomerSocialNetworksCompletedEventHandler
-        
-        Public Event GetCustomerLeadSocialNetworksCompleted As GetCustomerLeadSocialNetworksCompletedEventHandler
-        
-        Public Event SetCustomerSocialNetworksCompleted As SetCustomerSocialNetworksCompletedEventHandler
-        
-        Public Event SetCustomerLeadSocialNetworksCompleted As SetCustomerLeadSocialNetworksCompletedEventHandler
-        
-        Public Event CreateCustomerWallItemCompleted As CreateCustomerWallItemCompletedEventHandler
-        
-        Public Event DeleteCustomerWallItemCompleted As DeleteCustomerWallItemCompletedEventHandler
-        
-        Public Event GetCustomerWallCompleted As GetCustomerWallCompletedEventHandler
-        
-        Public Event UpdateItemCompleted As UpdateItemCompletedEventHandler
-        
-        Public Event CreateItemCompleted As CreateItemCompletedEventHandler
-        
-        Public Event SetItemPriceCompleted As SetItemPriceCompletedEventHandler
-        
-        Public Event SetItemWarehouseCompleted As SetItemWarehouseCompletedEventHandler
-        
-        Public Event SetItemCountryRegionCompleted As SetItemCountryRegionCompletedEventHandler
-        
-        Public Event GetItemCountryRegionCompleted As GetItemCountryRegionCompletedEventHandler
-        
-        Public Event SetItemImageCompleted As SetItemImageCompletedEventHandler
-        
-        Public Event CreateCustomerFileCompleted As CreateCustomerFileCompletedEventHandler
-        
         Public Event CreateCustomerInquiryCompleted As CreateCustomerInquiryCompletedEventHandler
         
         Public Event GetCustomerBalancesCompleted As GetCustomerBalancesCompletedEventHandler
