@@ -204,6 +204,7 @@ Public Class Form1
 
                 ' GetContinuation returns Nothing on the last page, which ends the loop.
                 customerOrderPage = response.GetContinuation()
+                i += 1
 
 
             Loop While customerOrderPage IsNot Nothing

@@ -46,8 +46,12 @@ Public Class JobTests
         Dim server = StartService(rows)
         Try
             Using form As Form = StartMainForm()
+                Dim output As TextWriter = System.Console.Out, console As New StringWriter()
+                System.Console.SetOut(console)
                 Dim messages As List(Of String) = Click(form, "MetroButton1")
+                System.Console.SetOut(output)
                 Assert.Equal({"Success! Fields Cleared :)"}, messages)
+                Assert.Equal({"Page 1:", "Page 2:", "Page 3:"}, console.ToString().Split({vbLf}, StringSplitOptions.None).Where(Function(line) line.StartsWith("Page")).Select(Function(line) line.Trim()))
                 Assert.All(Enumerable.Range(1, 8), Sub(id) Assert.Equal("", Field8(server, id)))
                 Assert.Equal({"1899", "", "19000"}, {9, 10, 11}.Select(Function(id) Field8(server, id)))
             End Using

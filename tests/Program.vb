@@ -8,7 +8,6 @@ Imports System.Reflection
 ''' </summary>
 Public Module Program
     Private ReadOnly App As Assembly = GetType(UpdateIXVARA.Form1).Assembly
-    Private nextPort As Integer = 18700 + Process.GetCurrentProcess().Id Mod 500
 
     Public Function StartMainForm() As Form
         Dim application As Object = Activator.CreateInstance(App.GetType("UpdateIXVARA.My.MyApplication"), nonPublic:=True)
@@ -23,13 +22,16 @@ Public Module Program
     Public Function StartService(ParamArray rows As String()) As SolneniaService.SolneniaServer
         Dim dataFile As String = Path.GetTempFileName()
         File.WriteAllLines(dataFile, {"CustomerID,Field8"}.Concat(rows))
-        nextPort += 1
-        Dim server As New SolneniaService.SolneniaServer(nextPort, dataFile)
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim server As New SolneniaService.SolneniaServer(port, dataFile)
         server.Start()
         Dim settings As Object = App.GetType("UpdateIXVARA.My.MySettings").GetProperty("Default").GetValue(Nothing)
         Dim item As PropertyInfo = settings.GetType().GetProperty("Item", {GetType(String)})
-        item.SetValue(settings, "http://127.0.0.1:" & nextPort & "/api", {"UpdateIXVARA_com_solnenia_api_SolneniaApi"})
-        item.SetValue(settings, "http://127.0.0.1:" & nextPort & "/model", {"UpdateIXVARA_SytarelOdata_SolneniaContext"})
+        item.SetValue(settings, "http://127.0.0.1:" & port & "/api", {"UpdateIXVARA_com_solnenia_api_SolneniaApi"})
+        item.SetValue(settings, "http://127.0.0.1:" & port & "/model", {"UpdateIXVARA_SytarelOdata_SolneniaContext"})
         Return server
     End Function
 
