@@ -36,7 +36,8 @@ Public Class JobTests
             form.Controls("MetroTextBox1").Text = Path.Combine(Path.GetTempPath(), "no such workbook.xlsx")
             Dim messages As List(Of String) = Click(form, "MetroButton2")
             Assert.Equal(1, messages.Count)
-            Assert.StartsWith("Sorry Something Went Wrong :/" & vbCrLf, messages(0).Replace(vbLf, vbCrLf).Replace(vbCr & vbCrLf, vbCrLf))
+            Assert.StartsWith("Sorry Something Went Wrong :/", messages(0))
+            Assert.Contains("no such workbook.xlsx", messages(0))
         End Using
     End Sub
 
