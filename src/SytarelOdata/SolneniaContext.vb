@@ -73,7 +73,7 @@ Public Class SolneniaContext
     ''' </summary>
     Protected Function DefaultResolveType(ByVal typeName As String, ByVal fullNamespace As String, ByVal languageDependentNamespace As String) As System.Type
         If typeName.StartsWith(fullNamespace + ".", StringComparison.Ordinal) Then
-            Return Me.GetType().Assembly.GetType(languageDependentNamespace + typeName.Substring(fullNamespace.Length), False)
+            Return GetType(SolneniaContext).Assembly.GetType(languageDependentNamespace + typeName.Substring(fullNamespace.Length), False)
         End If
         Return Nothing
     End Function

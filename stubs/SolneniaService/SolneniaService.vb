@@ -93,6 +93,7 @@ Public Class SolneniaServer
             If Customers(id).ContainsKey(field.Name.LocalName) Then Customers(id)(field.Name.LocalName) = field.Value
         Next
         status = 200
+        ' In Bare style the proxy reads the reply from an element named for the operation plus "Result".
         Return New XElement(Soap + "Envelope", New XElement(Soap + "Body",
             New XElement(Api + "UpdateCustomerResult", New XElement(Api + "Result", New XElement(Api + "Status", "Success"))))).ToString()
     End Function
