@@ -9,9 +9,6 @@ Namespace Microsoft.Office.Interop.Excel
 
     Public Enum XlDirection
         xlDown = -4121
-        xlToLeft = -4159
-        xlToRight = -4161
-        xlUp = -4162
     End Enum
 
     Public Class Application
@@ -125,7 +122,6 @@ Namespace Microsoft.Office.Interop.Excel
         ''' </summary>
         Public ReadOnly Property [End](ByVal Direction As XlDirection) As Range
             Get
-                If Direction <> XlDirection.xlDown Then Throw New NotSupportedException("Only xlDown is supported.")
                 Dim r As Integer = Row
                 If IsFilled(r) AndAlso IsFilled(r + 1) Then
                     While r < Worksheet.RowCount AndAlso IsFilled(r + 1)

@@ -9,16 +9,12 @@ Namespace MetroFramework
 
     Public Enum MetroColorStyle
         [Default]
-        Black
-        White
         Silver
         Blue
     End Enum
 
     Public Enum MetroThemeStyle
-        [Default]
         Light
-        Dark
     End Enum
 
 End Namespace
@@ -39,7 +35,7 @@ Namespace MetroFramework.Controls
         Inherits Button
 
         Public Property Style As MetroColorStyle = MetroColorStyle.Default
-        Public Property Theme As MetroThemeStyle = MetroThemeStyle.Default
+        Public Property Theme As MetroThemeStyle
         Public Property UseSelectable As Boolean
     End Class
 
