@@ -15,14 +15,16 @@ Public Class Form1
 
         ' Create a variable to store the location of the current excel file as a string
         Dim xlsxFILE As String = MetroTextBox1.Text
+        Dim xlApp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
 
         Try
 
 
             ' Now create the Excel Interop Application and open the File
-            Dim xlApp As New Microsoft.Office.Interop.Excel.Application
+            xlApp = New Microsoft.Office.Interop.Excel.Application
             xlApp.Visible = True
-            Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook = xlApp.Workbooks.Open(xlsxFILE)
+            xlWorkBook = xlApp.Workbooks.Open(xlsxFILE)
             Dim xlWorkSheet As Microsoft.Office.Interop.Excel.Worksheet = xlWorkBook.Sheets(1)
 
             ' Count the number of rows in column A  
@@ -31,6 +33,7 @@ Public Class Form1
             ' End(xlDown) stops at the last filled cell before the first blank in column A, so
             ' rows after a gap are never read.
             xlLastRow = rowCOUNT.End(Microsoft.Office.Interop.Excel.XlDirection.xlDown).Row
+            If String.IsNullOrEmpty(Convert.ToString(xlWorkSheet.Cells(2, 1).Value)) Then xlLastRow = 1
             Dim i As Integer
             ' Row 1 is treated as a header; customer numbers start at row 2.
             For i = 2 To xlLastRow
@@ -44,8 +47,6 @@ Public Class Form1
             Next i
 
 
-            ' Quit the Application
-            xlApp.Quit()
             MsgBox("Success! Fields Updated with Value 1900 :)")
 
 
@@ -53,6 +54,10 @@ Public Class Form1
             Dim message As String
             message = "Sorry Something Went Wrong :/"
             MsgBox(message & vbNewLine & ex.Message)
+        Finally
+            If xlWorkBook IsNot Nothing Then xlWorkBook.Close(False)
+            ' Quit the Application
+            If xlApp IsNot Nothing Then xlApp.Quit()
         End Try ' Error trap
     End Sub
 
@@ -210,8 +215,8 @@ Public Class Form1
             Loop While customerOrderPage IsNot Nothing
 
             MsgBox("Success! Fields Cleared :)")
-        Catch queryError As Data.Services.Client.DataServiceQueryException
-            Throw New ApplicationException("An error occurred during query execution.", queryError)
+        Catch queryError As Exception
+            MsgBox("An error occurred during query execution." & vbNewLine & queryError.Message)
         End Try
 
 

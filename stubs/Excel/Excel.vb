@@ -43,6 +43,10 @@ Namespace Microsoft.Office.Interop.Excel
 
     Public Class Workbook
         Public ReadOnly Property Sheets As New Sheets()
+
+        ''' <summary>Nothing stays open: Open has read the whole file and closed it.</summary>
+        Public Sub Close(ByVal SaveChanges As Object)
+        End Sub
     End Class
 
     Public Class Sheets
