@@ -24,6 +24,9 @@ Public Class JobTests
                 Assert.Contains("999", messages(0))
                 Assert.Equal("Success! Fields Updated with Value 1900 :)", messages(1))
                 Assert.Equal({"1900", "1900", "", ""}, {101, 102, 103, 104}.Select(Function(id) Field8(server, id)))
+                form.Controls("MetroTextBox1").Text = Path.Combine(Path.GetDirectoryName(Workbook), "blank-second-row.xlsx")
+                Assert.Equal({"Success! Fields Updated with Value 1900 :)"}, Click(form, "MetroButton2"))
+                Assert.Equal("", Field8(server, 103))
             End Using
         Finally
             server.Stop()
@@ -55,6 +58,9 @@ Public Class JobTests
                 Assert.Equal({"Page 1:", "Page 2:", "Page 3:"}, console.ToString().Split({vbLf}, StringSplitOptions.None).Where(Function(line) line.StartsWith("Page")).Select(Function(line) line.Trim()))
                 Assert.All(Enumerable.Range(1, 8), Sub(id) Assert.Equal("", Field8(server, id)))
                 Assert.Equal({"1899", "", "19000"}, {9, 10, 11}.Select(Function(id) Field8(server, id)))
+                server.Stop()
+                Dim failure As String = Assert.Single(Click(form, "MetroButton1"))
+                Assert.StartsWith("An error occurred during query execution.", failure)
             End Using
         Finally
             server.Stop()
