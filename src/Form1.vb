@@ -161,20 +161,20 @@ Public Class Form1
     ''' </summary>
     Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MetroButton1.Click
 
-        Dim serviceProviderOrderFields_Uri As New Uri(My.Settings.UpdateIXVARA_SytarelOdata_SolneniaContext)
-        Dim serviceProviderOrderFieldscontext As SytarelOdata.SolneniaContext = New SytarelOdata.SolneniaContext(serviceProviderOrderFields_Uri)
-        serviceProviderOrderFieldscontext.Credentials = New System.Net.NetworkCredential("apiuser", "YOUR_API_PASSWORD")
+        Dim solneniaModel_Uri As New Uri(My.Settings.UpdateIXVARA_SytarelOdata_SolneniaContext)
+        Dim solneniaContext As SytarelOdata.SolneniaContext = New SytarelOdata.SolneniaContext(solneniaModel_Uri)
+        solneniaContext.Credentials = New System.Net.NetworkCredential("apiuser", "YOUR_API_PASSWORD")
         Dim CusID As String
 
 
         ' Load the first page of results.
 
 
-        Dim customerOrderPage As Data.Services.Client.DataServiceQueryContinuation(Of SytarelOdata.Customer) = Nothing
+        Dim customerPage As Data.Services.Client.DataServiceQueryContinuation(Of SytarelOdata.Customer) = Nothing
 
 
         ' The Where filter is sent to the service, so only matching customers come back.
-        Dim query As Data.Services.Client.DataServiceQuery(Of SytarelOdata.Customer) = serviceProviderOrderFieldscontext.Customers.Where(Function(c) c.Field8 = 1900)
+        Dim query As Data.Services.Client.DataServiceQuery(Of SytarelOdata.Customer) = solneniaContext.Customers.Where(Function(c) c.Field8 = 1900)
 
         Dim response As Data.Services.Client.QueryOperationResponse(Of SytarelOdata.Customer)
 
@@ -193,26 +193,26 @@ Public Class Form1
 
                 ' The first pass uses the response from query.Execute; later passes fetch the next
                 ' page from the continuation.
-                If customerOrderPage IsNot Nothing Then
+                If customerPage IsNot Nothing Then
 
 
-                    response = serviceProviderOrderFieldscontext.Execute(customerOrderPage)
+                    response = solneniaContext.Execute(customerPage)
 
 
                 End If
-                For Each customerOrder As SytarelOdata.Customer In response
-                    CusID = customerOrder.CustomerID
+                For Each customer As SytarelOdata.Customer In response
+                    CusID = customer.CustomerID
                     clearIXVARA(CusID)
 
                 Next
 
 
                 ' GetContinuation returns Nothing on the last page, which ends the loop.
-                customerOrderPage = response.GetContinuation()
+                customerPage = response.GetContinuation()
                 i += 1
 
 
-            Loop While customerOrderPage IsNot Nothing
+            Loop While customerPage IsNot Nothing
 
             MsgBox("Success! Fields Cleared :)")
         Catch queryError As Exception
