@@ -51,9 +51,7 @@ Public Class Form1
 
 
         Catch ex As Exception
-            Dim message As String
-            message = "Sorry Something Went Wrong :/"
-            MsgBox(message & vbNewLine & ex.Message)
+            MsgBox("Sorry Something Went Wrong :/" & vbNewLine & ex.Message)
         Finally
             If xlWorkBook IsNot Nothing Then xlWorkBook.Close(False)
             ' Quit the Application
@@ -63,7 +61,6 @@ Public Class Form1
 
     Private Sub clearIXVARA(cusID As String)
 
-        Dim Message As String
         Try
 
             Dim USERname As String = "apiuser"
@@ -86,10 +83,9 @@ Public Class Form1
             ' 1900 query.
             UPDATE.Field8 = ""
 
-            Dim RESPONSE As com.solnenia.api.UpdateCustomerResponse = WS.UpdateCustomer(UPDATE)
+            WS.UpdateCustomer(UPDATE)
         Catch ex As Exception
-            Message = "Sorry Something Went Wrong :/"
-            MsgBox(Message & vbNewLine & ex.Message)
+            MsgBox("Sorry Something Went Wrong :/" & vbNewLine & ex.Message)
 
         End Try
 
@@ -101,7 +97,6 @@ Public Class Form1
     ''' </summary>
     Private Sub UpdateIXVARA(cusID As String)
 
-        Dim Message As String
         Try
 
             Dim USERname As String = "apiuser"
@@ -124,10 +119,9 @@ Public Class Form1
             ' find these customers.
             UPDATE.Field8 = 1900
 
-            Dim RESPONSE As com.solnenia.api.UpdateCustomerResponse = WS.UpdateCustomer(UPDATE)
+            WS.UpdateCustomer(UPDATE)
         Catch ex As Exception
-            Message = "Sorry Something Went Wrong :/"
-            MsgBox(Message & vbNewLine & ex.Message)
+            MsgBox("Sorry Something Went Wrong :/" & vbNewLine & ex.Message)
 
         End Try
 
@@ -136,23 +130,17 @@ Public Class Form1
 
     Private Sub MetroButton3_Click(sender As Object, e As EventArgs) Handles MetroButton3.Click
         Try
-            Dim fileNAME As String
-
             Using theDialog As New OpenFileDialog
                 ' If the dialog is cancelled, the text box keeps its previous path.
                 If theDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                    fileNAME = theDialog.FileName
-
                     ' SET VALUE TEXTBOX
-                    MetroTextBox1.Text = fileNAME
+                    MetroTextBox1.Text = theDialog.FileName
                     MetroTextBox1.Refresh()
                 End If
             End Using
 
         Catch ex As Exception
-            Dim message As String
-            message = "You didn't Select a Sheet!"
-            MsgBox(message & vbNewLine & ex.Message)
+            MsgBox("You didn't Select a Sheet!" & vbNewLine & ex.Message)
         End Try ' Error trap
     End Sub
 
@@ -223,7 +211,6 @@ Public Class Form1
     End Sub
 
     Private Sub MetroButton2_Click(sender As Object, e As EventArgs) Handles MetroButton2.Click
-        Dim value As Integer = 1
-        changeIXVARA(value)
+        changeIXVARA(1)
     End Sub
 End Class
